@@ -21,8 +21,8 @@ Module Dumpfile
                                 ByVal r_width As String, ByVal r_height As String, ByVal r_VSync As String, ByVal d3d9_TripleBuffering As String, _
                                 ByVal r_displayinfo As String, ByVal sys_physics_CPU As String)
 
-        ' The resource name is the assembly name plus this suffix, e.g. "10", "High", "Max",
-        ' "Custom" gives ".10-High-Max-Custom.cfg".
+        ' The resource name is the assembly name plus this suffix, e.g. "dx10", "us", "lvl4+",
+        ' "system" gives ".dx10-us-lvl4+-system.cfg".
         Dim line As String = "." & DirectXVersion & "-" & ShadowType & "-" & ConfigLevel & "-" & ConfigType & ".cfg"
         ' Slots 0 to 272; a preset over 273 lines throws, and slot 272 is always overwritten with
         ' r_fullscreen.

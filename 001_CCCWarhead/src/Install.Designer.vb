@@ -57,6 +57,7 @@ Partial Class Install
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 1000
         '
         'Install
