@@ -117,7 +117,7 @@ Handles grpUS.CheckedChanged, grpRS.CheckedChanged
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim strErrormessage As String = ""
         Dim I As Integer = 0
-        Dumpfile.Installdir = "\"
+        Dumpfile.Installdir = AppDomain.CurrentDomain.BaseDirectory
         If Dumpfile.DirectXVersion = "" Then
             strErrormessage &= vbCrLf & "-Please select a DirectX version."
             I += 1
@@ -147,7 +147,7 @@ Handles grpUS.CheckedChanged, grpRS.CheckedChanged
         Else
             Dumpfile.r_VSync = 0
         End If
-        If Dumpfile.DirectXVersion = "10" Then
+        If Dumpfile.DirectXVersion = "dx10" Then
             If MessageBox.Show("Enable d3d9 triple buffering?", "D3D9", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 Dumpfile.d3d9_TripleBuffering = 1
             Else
