@@ -68,7 +68,9 @@ Public Class InstallerTests
         Finally
             Registry.LocalMachine.DeleteSubKeyTree(key)
         End Try
-        Assert.True(Reg.RegValue(RegistryHive.LocalMachine, key, "InstallPath", "") = "")
+        Dim errInfo As String = ""
+        Assert.True(Reg.RegValue(RegistryHive.LocalMachine, key, "InstallPath", errInfo) = "")
+        Assert.Equal("No value found for requested registry key", errInfo)
     End Sub
 
     <Fact>

@@ -37,7 +37,7 @@ Module Reg
             ByVal Hive As RegistryHive, _
             ByVal Key As String, _
             ByVal ValueName As String, _
-            ByVal ErrInfo As String) _
+            ByRef ErrInfo As String) _
             As String
 
         Dim RegBase As RegistryKey
@@ -83,6 +83,7 @@ Module Reg
             ErrInfo = ex.Message
 
         Finally
+            If Not RegK Is Nothing Then RegK.Close()
             ' This runs after success or failure. In VB, Nothing equals an empty string here, so a
             ' missing key, a missing value and an empty value all get this same message.
             If ErrInfo = "" And ErReply = "" Then
