@@ -103,7 +103,7 @@ Public Class InstallerTests
     <Fact>
     Public Sub InstallWritesConfigTweaksAndExtrasThenShowsCompleted()
         Dumpfile.Installdir = game & "\"
-        Dumpfile.DirectXVersion = "dx10" : Dumpfile.ShadowType = "us" : Dumpfile.ConfigLevel = "lvl4+" : Dumpfile.ConfigType = "system"
+        Dumpfile.DirectXVersion = "dx9" : Dumpfile.ShadowType = "us" : Dumpfile.ConfigLevel = "lvl4+" : Dumpfile.ConfigType = "system"
         Dumpfile.AITweak = "Doom"
         Using prompts As New Prompts(DialogResult.Yes, DialogResult.No, DialogResult.Yes, "1")
             Forms.Install.Show()
@@ -112,7 +112,7 @@ Public Class InstallerTests
         End Using
 
         Dim config As String() = File.ReadAllLines(Path.Combine(game, "system.cfg"))
-        Assert.Equal({"-- dx10-us-lvl4+-system", "r_width = ", "r_height = ", "r_VSync = 1", "d3d9_TripleBuffering = 0", "r_displayinfo = 1", "sys_physics_CPU = 1"}, config.Take(7))
+        Assert.Equal({"-- dx9-us-lvl4+-system", "r_width = ", "r_height = ", "r_VSync = 1", "d3d9_TripleBuffering = 0", "r_displayinfo = 1", "sys_physics_CPU = 1"}, config.Take(7))
         Assert.Equal("r_fullscreen = 1", config.Last())
         Assert.True(File.Exists(Path.Combine(game, "Game", "config", "diff_bauer.cfg")))
         Assert.True(File.Exists(Path.Combine(game, "Game", "config", "diff_hard.cfg")))
@@ -124,9 +124,9 @@ Public Class InstallerTests
     End Sub
 
     <Fact>
-    Public Sub InstallSkipsTripleBufferingForDirectX9()
+    Public Sub InstallSkipsTripleBufferingForDirectX10()
         Dumpfile.Installdir = game & "\"
-        Dumpfile.DirectXVersion = "dx9" : Dumpfile.ShadowType = "rs" : Dumpfile.ConfigLevel = "lvl1" : Dumpfile.ConfigType = "autoexec"
+        Dumpfile.DirectXVersion = "dx10" : Dumpfile.ShadowType = "rs" : Dumpfile.ConfigLevel = "lvl1" : Dumpfile.ConfigType = "autoexec"
         Dumpfile.AITweak = ""
         Using prompts As New Prompts(DialogResult.No, DialogResult.No, "0")
             Forms.Install.Show()

@@ -3,7 +3,8 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal prompts that the code under test opens, in order, from a timer on the test's
 ''' own thread: a DialogResult for a MessageBox, a String for an InputBox. Each prompt's text is
-''' kept in Seen. A prompt with no answer left is cancelled, so no test ever waits on one.
+''' kept in Seen. A prompt with no answer left, or a MessageBox given a String, is cancelled, so no
+''' test ever waits on one.
 ''' </summary>
 Friend Class Prompts
     Implements IDisposable
@@ -26,7 +27,7 @@ Friend Class Prompts
             Dim box As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
             If box Is Nothing Then
                 Seen.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = If(answer Is Nothing, DialogResult.Cancel, CType(answer, DialogResult))
+                f.DialogResult = If(TypeOf answer Is DialogResult, CType(answer, DialogResult), DialogResult.Cancel)
             Else
                 Seen.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
                 If answer Is Nothing Then f.DialogResult = DialogResult.Cancel : Continue For

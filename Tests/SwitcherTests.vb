@@ -26,13 +26,13 @@ Public Class SwitcherTests
     <Fact>
     Public Sub SwitchWritesTheConfigIntoItsOwnFolder()
         form.Medium.PerformClick()
-        Using prompts As New Prompts(DialogResult.No, DialogResult.Yes, "2", DialogResult.OK)
+        Using prompts As New Prompts(DialogResult.No, DialogResult.Yes, DialogResult.Yes, "2", DialogResult.OK)
             form.Button1.PerformClick()
-            Assert.Equal(4, prompts.Seen.Count)
+            Assert.Equal(5, prompts.Seen.Count)
             Assert.Contains(AppDomain.CurrentDomain.BaseDirectory, prompts.Seen.Last())
         End Using
         Dim screen As Drawing.Rectangle = Windows.Forms.Screen.PrimaryScreen.Bounds
-        Assert.Equal({"-- dx9-rs-lvl3-autoexec", "r_width = " & screen.Width, "r_height = " & screen.Height, "r_VSync = 0", "r_displayinfo = 1", "sys_physics_CPU = 2"}, File.ReadAllLines(config).Take(6))
+        Assert.Equal({"-- dx9-rs-lvl3-autoexec", "r_width = " & screen.Width, "r_height = " & screen.Height, "r_VSync = 0", "d3d9_TripleBuffering = 1", "r_displayinfo = 1", "sys_physics_CPU = 2"}, File.ReadAllLines(config).Take(7))
     End Sub
 
     <Fact>

@@ -35,7 +35,7 @@ Public Class Install
         ProgressBar1.Value += 10
 
         ' For any other version d3d9_TripleBuffering keeps its earlier value.
-        If DirectXVersion = "dx10" Then
+        If DirectXVersion = "dx9" Then
             If MessageBox.Show("Enable d3d9 triple buffering?", "D3D9", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                 d3d9_TripleBuffering = 1
             Else

@@ -147,7 +147,7 @@ Handles grpUS.CheckedChanged, grpRS.CheckedChanged
         Else
             Dumpfile.r_VSync = 0
         End If
-        If Dumpfile.DirectXVersion = "dx10" Then
+        If Dumpfile.DirectXVersion = "dx9" Then
             If MessageBox.Show("Enable d3d9 triple buffering?", "D3D9", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 Dumpfile.d3d9_TripleBuffering = 1
             Else
