@@ -3,7 +3,7 @@ Option Compare Text
 Public Class Install
     Dim i As Integer
 
-    Private Sub _8_Install_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Install_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     ''' <summary>
