@@ -69,9 +69,9 @@ Public Class LoC
     End Sub
 
     ''' <summary>
-    ''' Handles MouseEnter despite its name, and each level's tooltip is set on its first hover.
+    ''' Each level's tooltip is set on its first hover.
     ''' </summary>
-    Private Sub Low_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter, UltraHigh.MouseEnter
+    Private Sub Low_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter, UltraHigh.MouseEnter
         If sender Is Low Then
             Information.Text = "CPU: " & vbCrLf & "Single core processor" & vbCrLf & vbCrLf & "Graphics: " & vbCrLf & "8600/8500 256MB and up" & vbCrLf & "performance is acceptable" & vbCrLf & vbCrLf & "RAM: " & vbCrLf & "1GB and up"
             Me.ToolTip1.SetToolTip(Me.Low, "'OLD'Gaming PC")

@@ -5,7 +5,7 @@ Public Class Form1
     ''' Runs on MouseEnter, so the requirements text changes as the pointer moves over each level.
     ''' Nothing resets it when the pointer leaves.
     ''' </summary>
-    Private Sub Low_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub Low_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) _
 Handles UltraHigh.MouseEnter, Low.MouseEnter, LowToMedium.MouseEnter, Medium.MouseEnter, MediumToHigh.MouseEnter, High.MouseEnter
         If sender Is Low Then
             Information.Text = "CPU: " & vbCrLf & "Single core processor" & vbCrLf & vbCrLf & "Graphics: " & vbCrLf & "8600/8500 256MB and up" & vbCrLf & _
@@ -56,7 +56,7 @@ Handles UltraHigh.MouseEnter, Low.MouseEnter, LowToMedium.MouseEnter, Medium.Mou
     ''' The result is empty when vdx9 is unchecked and the sender is not a checked vdx10. For
     ''' example, vdx9 firing as it is unchecked gives "". Button1 rejects an empty DirectXVersion.
     ''' </summary>
-    Private Sub xpdx9_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub vdx9_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles vdx9.CheckedChanged, vdx10.CheckedChanged
         Dim TempDirectX As String = ""
         If vdx9.Checked = True Then
@@ -76,7 +76,7 @@ Handles UltraHigh.MouseEnter, Low.MouseEnter, LowToMedium.MouseEnter, Medium.Mou
     ''' Wired to Click, not CheckedChanged, so setting Low.Checked in Form1_Load does not run this.
     ''' That is why Form1_Load sets ConfigLevel itself.
     ''' </summary>
-    Private Sub Low_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub Low_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
 Handles UltraHigh.Click, Low.Click, LowToMedium.Click, Medium.Click, MediumToHigh.Click, High.Click
         Static intLevelCheck As Integer
         If sender Is Low Then
