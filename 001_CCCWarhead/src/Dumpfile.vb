@@ -23,13 +23,13 @@ Module Dumpfile
 
         ' The resource name is the assembly name plus this suffix, e.g. "dx10", "us", "lvl4+",
         ' "system" gives ".dx10-us-lvl4+-system.cfg".
-        Dim line As String = "." & DirectXVersion & "-" & ShadowType & "-" & ConfigLevel & "-" & ConfigType & ".cfg"
+        Dim presetName As String = "." & DirectXVersion & "-" & ShadowType & "-" & ConfigLevel & "-" & ConfigType & ".cfg"
         ' Slots 0 to 272; a preset over 273 lines throws, and slot 272 is always overwritten with
         ' r_fullscreen.
         Dim newConfig(272) As String
         Dim assem As Assembly = System.Reflection.Assembly.GetEntryAssembly
-        Dim realName As String = assem.GetName.Name.ToString
-        Dim stream As System.IO.Stream = assem.GetManifestResourceStream(realName & line)
+        Dim realName As String = assem.GetName.Name
+        Dim stream As System.IO.Stream = assem.GetManifestResourceStream(realName & presetName)
         Dim sr As System.IO.StreamReader
         Dim II As Integer
         ' With no matching resource every slot stays Nothing and 273 empty lines are written.
